@@ -14,29 +14,35 @@ Public Class DataAccess
         MyConnection.Close()
         MyConnection = Nothing
     End Sub
-    Public Function ExecuteCommand(ByVal SQLText As String) As Integer
+    Public Function ExecuteCommand(ByVal SQLText As String, ByVal ParamArray Parameters() As SqlCeParameter) As Integer
         Dim Com As New SqlCeCommand
         Com.Connection = MyConnection
         Com.CommandType = CommandType.Text
         Com.CommandText = SQLText
+        ' New SQL passes its values as parameters (@name); the SQL of the first commit has none.
+        Com.Parameters.AddRange(Parameters)
         Return Com.ExecuteNonQuery
     End Function
-    Public Function GetData(ByVal SQLText As String) As SqlCeDataReader
+    Public Function GetData(ByVal SQLText As String, ByVal ParamArray Parameters() As SqlCeParameter) As SqlCeDataReader
         Dim Com As New SqlCeCommand
         Com.Connection = MyConnection
         Com.CommandType = CommandType.Text
         Com.CommandText = SQLText
+        ' New SQL passes its values as parameters (@name); the SQL of the first commit has none.
+        Com.Parameters.AddRange(Parameters)
         Dim Ds As SqlCeDataReader
         ' The reader reads through the shared connection, so it only works until Dispose closes
         ' it.
         Ds = Com.ExecuteReader
         Return Ds
     End Function
-    Public Function GetScalar(ByVal SQLText As String) As Object
+    Public Function GetScalar(ByVal SQLText As String, ByVal ParamArray Parameters() As SqlCeParameter) As Object
         Dim Com As New SqlCeCommand
         Com.Connection = MyConnection
         Com.CommandType = CommandType.Text
         Com.CommandText = SQLText
+        ' New SQL passes its values as parameters (@name); the SQL of the first commit has none.
+        Com.Parameters.AddRange(Parameters)
         ' Gives the first column of the first row, or Nothing when no rows come back.
         Return Com.ExecuteScalar
     End Function

@@ -150,6 +150,8 @@ Namespace MyDatabaseDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlServerCe.SqlCeConnection()
+            Me._connection.ConnectionString = Global.NORLEVO.My.MySettings.Default.MyDatabaseConnectionString & ";Password=" & PublicVariables.BMW
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
