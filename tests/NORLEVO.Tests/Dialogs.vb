@@ -2,11 +2,13 @@
 ''' Answers, one after another, the modal dialogs that the code under test opens: a message box, an
 ''' InputBox or one of the program's own forms. Seen keeps what each dialog said (a message box's
 ''' text, else the dialog's title); a dialog with no answer left is closed and noted as unexpected.
+''' An answer that throws (a failed assertion) closes its dialog; Failure keeps the exception.
 ''' </summary>
 Public NotInheritable Class Dialogs
     Implements IDisposable
 
     Public ReadOnly Seen As New List(Of String)
+    Public Failure As Exception
     Private ReadOnly answers As Queue(Of Action(Of Form))
     Private ReadOnly answered As New HashSet(Of Form)
     Private WithEvents ticker As New Timer With {.Interval = 20}
@@ -59,7 +61,14 @@ Public NotInheritable Class Dialogs
             dialog.BeginInvoke(New MethodInvoker(AddressOf dialog.Close))
         Else
             Dim answer As Action(Of Form) = answers.Dequeue()
-            dialog.BeginInvoke(New MethodInvoker(Sub() answer(dialog)))
+            dialog.BeginInvoke(New MethodInvoker(Sub()
+                                                     Try
+                                                         answer(dialog)
+                                                     Catch ex As Exception
+                                                         If Failure Is Nothing Then Failure = ex
+                                                         dialog.Close()
+                                                     End Try
+                                                 End Sub))
         End If
     End Sub
 

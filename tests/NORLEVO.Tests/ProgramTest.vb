@@ -18,10 +18,12 @@ Public MustInherit Class ProgramTest
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(aControl, {EventArgs.Empty})
     End Sub
 
-    ' Clicks the control and answers the dialogs it opens; gives what they said.
+    ' Clicks the control and answers the dialogs it opens; gives what they said. An answer that
+    ' failed fails the test here.
     Public Shared Function ClickAnswering(ByVal aControl As Control, ByVal ParamArray answers() As Action(Of Form)) As List(Of String)
         Using open As New Dialogs(answers)
             Click(aControl)
+            If open.Failure IsNot Nothing Then Throw New Exception("A dialog's answer failed", open.Failure)
             Return open.Seen
         End Using
     End Function
