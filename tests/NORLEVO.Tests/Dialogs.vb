@@ -10,7 +10,7 @@ Public NotInheritable Class Dialogs
     Public ReadOnly Seen As New List(Of String)
     Public Failure As Exception
     Private ReadOnly answers As Queue(Of Action(Of Form))
-    Private ReadOnly answered As New HashSet(Of Form)
+    Private ReadOnly answered As New List(Of Form)
     Private WithEvents ticker As New Timer With {.Interval = 20}
 
     Public Sub New(ByVal ParamArray answers() As Action(Of Form))
@@ -72,7 +72,12 @@ Public NotInheritable Class Dialogs
         End If
     End Sub
 
+    ' The dialogs are disposed too, the last opened first: Mono would otherwise finalize them when
+    ' the tests end, after the forms that own them, and fail there.
     Public Sub Dispose() Implements IDisposable.Dispose
         ticker.Dispose()
+        For Each dialog As Form In Enumerable.Reverse(answered)
+            dialog.Dispose()
+        Next
     End Sub
 End Class
