@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ARAP
-    Inherits System.Windows.Forms.Form
+    Inherits ListForm
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -24,11 +24,12 @@ Partial Class ARAP
     Private Sub InitializeComponent()
         Me.SuspendLayout()
         '
+        'Delete
+        '
+        Me.Delete.Visible = False
+        '
         'ARAP
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
         Me.Name = "ARAP"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "AR / AP"

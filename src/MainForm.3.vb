@@ -173,7 +173,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub AddDepEntries(ByVal AccCode As String, ByVal PurchaseDate As Date, ByVal PurchasePrice As Integer, ByVal DepMonths As Integer)
+    Friend Sub AddDepEntries(ByVal AccCode As String, ByVal PurchaseDate As Date, ByVal PurchasePrice As Integer, ByVal DepMonths As Integer)
         Dim SeqDA As DataAccess
         Dim SubSeq As Object
         Dim MainSeq As String
