@@ -55,12 +55,6 @@ Public Class Voucher
         Fill(LineDept, New MyDatabaseDataSetTableAdapters.DEPTTableAdapter().GetData())
     End Sub
 
-    ' MainForm does not dispose the forms it shows. Left to the finalizer, Mono lays this form out
-    ' again once its fonts are gone, and the program ends in an error.
-    Private Sub Voucher_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        Me.Dispose()
-    End Sub
-
     ' The first column of the table (the code) is the value, the second what is shown; the list
     ' goes in order of code.
     Private Shared Sub Fill(ByVal aCombo As ComboBox, ByVal aTable As DataTable)
