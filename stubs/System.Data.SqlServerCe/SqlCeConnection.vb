@@ -11,10 +11,6 @@ Namespace System.Data.SqlServerCe
         Private connectionText As String = ""
         Friend Inner As SqliteConnection
 
-        Shared Sub New()
-            SqliteFunction.RegisterFunction(GetType(ExactSum))
-        End Sub
-
         Public Sub New()
         End Sub
 
@@ -171,7 +167,8 @@ Namespace System.Data.SqlServerCe
 
     ' SUM as SQL Server Compact adds numerics: exactly, so that 0.10 + 0.20 - 0.30 is 0. Each value
     ' is taken as a Decimal (a double to its 15 significant digits); the sum of whole numbers stays
-    ' whole, and no value at all gives NULL.
+    ' whole, and no value at all gives NULL. Its attribute has Mono.Data.Sqlite register it on every
+    ' connection.
     <SqliteFunction(Name:="SUM", Arguments:=1, FuncType:=FunctionType.Aggregate)> _
     Friend Class ExactSum
         Inherits SqliteFunction
