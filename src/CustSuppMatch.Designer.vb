@@ -140,7 +140,6 @@ Partial Class CustSuppMatch
         '
         'CustSuppMatch
         '
-        Me.AcceptButton = Me.MatchButton
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.CloseButton

@@ -53,6 +53,9 @@ Public Class Voucher
         Fill(LineAccount, New MyDatabaseDataSetTableAdapters.COATableAdapter().GetData())
         Fill(LineBranch, New MyDatabaseDataSetTableAdapters.BRANCHTableAdapter().GetData())
         Fill(LineDept, New MyDatabaseDataSetTableAdapters.DEPTTableAdapter().GetData())
+        ' The grid's new row was made before the columns had their lists: made again, it has them.
+        Lines.AllowUserToAddRows = False
+        Lines.AllowUserToAddRows = True
     End Sub
 
     ' The first column of the table (the code) is the value, the second what is shown; the list

@@ -112,6 +112,23 @@ Public Class MatchingTests
     End Sub
 
     <Fact>
+    Public Sub ReturnAfterPickingAPartySavesNoMatch()
+        Party("10300010001", "AR")
+        Document("10300010001", "CI2009010001", #1/5/2009#, 100, 0, "402")
+        Document("10300010001", "CN2009020001", #2/4/2009#, 0, 40, "402")
+        LogIn(Form, "ADMIN", "PASSWORD")
+
+        ClickAnswering(Form.CustomerMatching, Sub(dialog)
+                                                  Dim match = CType(dialog, NORLEVO.CustSuppMatch)
+                                                  match.Party.Focus()
+                                                  match.Party.SelectedValue = "10300010001"
+                                                  GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(match.Party, {Keys.Return})
+                                                  match.Close()
+                                              End Sub)
+        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM CUST_MATCH"))
+    End Sub
+
+    <Fact>
     Public Sub AnAmountOverEitherUnmatchedAmountOrZeroIsRefused()
         Party("10300010001", "AR")
         Document("10300010001", "CI2009010001", #1/5/2009#, 300, 0, "402")

@@ -21,10 +21,15 @@ Public Class PostingTests
         LogIn(Form, "ADMIN", "PASSWORD")
     End Sub
 
-    ' A line: the amount in the column the form shows (a JV's: debit when positive, else credit).
+    ' A line, entered in the grid's new row: the account picked from its cell's own list, then the
+    ' amount in the column the form shows (a JV's: debit when positive, else credit).
     Private Shared Sub AddLine(ByVal f As NORLEVO.Voucher, ByVal account As String, ByVal amount As Decimal)
-        Dim row As DataGridViewRow = f.Lines.Rows(f.Lines.Rows.Add())
-        row.Cells(f.LineAccount.Index).Value = account
+        Dim row As DataGridViewRow = f.Lines.Rows(f.Lines.NewRowIndex)
+        f.Lines.CurrentCell = row.Cells(f.LineAccount.Index)
+        f.Lines.BeginEdit(True)
+        Dim list As ComboBox = CType(f.Lines.EditingControl, ComboBox)
+        list.SelectedIndex = list.FindStringExact(account)
+        f.Lines.EndEdit()
         If f.LineDebit.Visible And amount > 0 Then row.Cells(f.LineDebit.Index).Value = amount Else row.Cells(f.LineCredit.Index).Value = Math.Abs(amount)
     End Sub
 
