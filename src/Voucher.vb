@@ -48,11 +48,14 @@ Public Class Voucher
         Fill(Party, Parties)
         ' The party is chosen each time: none is taken for granted.
         Party.SelectedIndex = -1
-        Fill(Branch, New MyDatabaseDataSetTableAdapters.BRANCHTableAdapter().GetData())
-        Fill(Dept, New MyDatabaseDataSetTableAdapters.DEPTTableAdapter().GetData())
+        ' The document's and the lines' lists each get their own view of one read of the table.
+        Dim Branches As DataTable = New MyDatabaseDataSetTableAdapters.BRANCHTableAdapter().GetData()
+        Dim Depts As DataTable = New MyDatabaseDataSetTableAdapters.DEPTTableAdapter().GetData()
+        Fill(Branch, Branches)
+        Fill(Dept, Depts)
         Fill(LineAccount, New MyDatabaseDataSetTableAdapters.COATableAdapter().GetData())
-        Fill(LineBranch, New MyDatabaseDataSetTableAdapters.BRANCHTableAdapter().GetData())
-        Fill(LineDept, New MyDatabaseDataSetTableAdapters.DEPTTableAdapter().GetData())
+        Fill(LineBranch, Branches)
+        Fill(LineDept, Depts)
         ' The grid's new row was made before the columns had their lists: made again, it has them.
         Lines.AllowUserToAddRows = False
         Lines.AllowUserToAddRows = True
