@@ -11,6 +11,7 @@ Partial Public Class MainForm
         ' Each click creates a new instance and opens it modally, so the main menu is blocked
         ' until it closes.
         FA1.ShowDialog()
+        FA1.Dispose()
     End Sub
 
     Private Sub AR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AR.Click
@@ -19,48 +20,57 @@ Partial Public Class MainForm
         Dim AcctRec As New ARAP
         AcctRec.AR_AP = "AR"
         AcctRec.ShowDialog()
+        AcctRec.Dispose()
     End Sub
 
     Private Sub AP_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AP.Click
         Dim AcctPay As New ARAP
         AcctPay.AR_AP = "AP"
         AcctPay.ShowDialog()
+        AcctPay.Dispose()
     End Sub
 
     Private Sub COA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles COA.Click
         Dim COA1 As New COA
         COA1.ShowDialog()
+        COA1.Dispose()
     End Sub
 
     Private Sub CI_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CI.Click
         Dim CI1 As New CI
         CI1.ShowDialog()
+        CI1.Dispose()
 
     End Sub
 
     Private Sub SI_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SI.Click
         Dim SI1 As New SI
         SI1.ShowDialog()
+        SI1.Dispose()
     End Sub
 
     Private Sub JV_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles JV.Click
         Dim JV1 As New JV
         JV1.ShowDialog()
+        JV1.Dispose()
     End Sub
 
     Private Sub Branches_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Branches.Click
         Dim Branch1 As New Branches
         Branch1.ShowDialog()
+        Branch1.Dispose()
     End Sub
 
     Private Sub Departments_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Departments.Click
         Dim DepartmentList1 As New Departments
         DepartmentList1.ShowDialog()
+        DepartmentList1.Dispose()
     End Sub
 
     Private Sub Users_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Users.Click
         Dim UserList1 As New Users
         UserList1.ShowDialog()
+        UserList1.Dispose()
     End Sub
 
     ' logon form action

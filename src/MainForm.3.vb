@@ -37,6 +37,7 @@ Partial Public Class MainForm
         ' The same DNCN form serves both debit and credit notes; only DrCr differs.
         aDNCN.DrCr = "Dr"
         aDNCN.ShowDialog()
+        aDNCN.Dispose()
     End Sub
 
     Private Sub CN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CN.Click
@@ -44,36 +45,42 @@ Partial Public Class MainForm
         aDNCN = New DNCN
         aDNCN.DrCr = "Cr"
         aDNCN.ShowDialog()
+        aDNCN.Dispose()
     End Sub
 
     Private Sub RV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RV.Click
         Dim aRV As RV
         aRV = New RV
         aRV.ShowDialog()
+        aRV.Dispose()
     End Sub
 
     Private Sub PV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PV.Click
         Dim aPV As PV
         aPV = New PV
         aPV.ShowDialog()
+        aPV.Dispose()
     End Sub
 
     Private Sub Ledger_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ledger.Click
         Dim aGeneralLedger As Ledger
         aGeneralLedger = New Ledger
         aGeneralLedger.ShowDialog()
+        aGeneralLedger.Dispose()
     End Sub
 
     Private Sub TrialBalance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrialBalance.Click
         Dim aTB As TB
         aTB = New TB
         aTB.ShowDialog()
+        aTB.Dispose()
     End Sub
 
     Private Sub Expenses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Expenses.Click
         Dim aExpenses As Expenses
         aExpenses = New Expenses
         aExpenses.ShowDialog()
+        aExpenses.Dispose()
     End Sub
 
     Private Sub CustomerMatching_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerMatching.Click
@@ -83,6 +90,7 @@ Partial Public Class MainForm
         ' differs.
         aCustSuppMatch.CustomerSupplier = "Customer"
         aCustSuppMatch.ShowDialog()
+        aCustSuppMatch.Dispose()
     End Sub
 
     Private Sub SupplierMatching_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupplierMatching.Click
@@ -90,6 +98,7 @@ Partial Public Class MainForm
         aCustSuppMatch = New CustSuppMatch
         aCustSuppMatch.CustomerSupplier = "Supplier"
         aCustSuppMatch.ShowDialog()
+        aCustSuppMatch.Dispose()
     End Sub
 
     Private Sub CustAgeing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustAgeing.Click
@@ -97,6 +106,7 @@ Partial Public Class MainForm
         aAgeing = New Ageing
         aAgeing.CustomerSupplier = "Customer"
         aAgeing.ShowDialog()
+        aAgeing.Dispose()
     End Sub
 
     Private Sub SuppAgeing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuppAgeing.Click
@@ -104,18 +114,21 @@ Partial Public Class MainForm
         aAgeing = New Ageing
         aAgeing.CustomerSupplier = "Supplier"
         aAgeing.ShowDialog()
+        aAgeing.Dispose()
     End Sub
 
     Private Sub ProfitLoss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfitLoss.Click
         Dim aPL As PL
         aPL = New PL
         aPL.ShowDialog()
+        aPL.Dispose()
     End Sub
 
     Private Sub BalanceSheet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BalanceSheet.Click
         Dim aBS As BS
         aBS = New BS
         aBS.ShowDialog()
+        aBS.Dispose()
     End Sub
 
     Private Sub CheckBalance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBalance.Click

@@ -57,6 +57,7 @@ Partial Public Class MainForm
   Private Sub CompanyInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompanyInfo.Click
     Dim MyCompanyInfo As New CompanyInfo
     MyCompanyInfo.ShowDialog()
+    MyCompanyInfo.Dispose()
     ' Checked after the dialog closes, so anything it set is seen; the Register label test stops
     ' the unlock and the thanks message from repeating on later opens.
     If Register.Visible = True And MyBaseLine.Length > 2 Then
