@@ -1,5 +1,6 @@
 Imports System.Data.SqlServerCe
 Imports System.IO
+Imports System.Globalization
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
@@ -16,8 +17,9 @@ Partial Public Class MainForm
             ' One DataAccess instance serves every query and is disposed only after the last
             ' reader has been closed.
             Dim db As New DataAccess
-            Dim reader As SqlCeDataReader
-            Dim sw As StreamWriter
+            Dim reader As SqlCeDataReader = Nothing
+            Dim sw As StreamWriter = Nothing
+            Try
             ' SELECT * makes the table's own column order decide what lands under each header
             ' name. The header lines are fixed text, so a column added or reordered in a table
             ' shifts every value after it without any error.
@@ -32,9 +34,11 @@ Partial Public Class MainForm
             ' An empty table still produces a file that holds only the header line.
             While reader.Read
                 ' A DBNull joined with a string by & becomes an empty string, so a null column
-                ' leaves an empty field between its commas. Numbers and dates are turned into text
-                ' using the current culture. Fields are joined by position only, with no quoting.
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6) & "," & reader.GetValue(7) & "," & reader.GetValue(8) & "," & reader.GetValue(9))
+                ' leaves an empty field between its commas. Dates are turned into text using the
+                ' current culture, amounts using the invariant culture (a point before the
+                ' decimals). Fields are joined by position, and a field holding a comma, quote or
+                ' line break is quoted.
+                sw.WriteLine(CsvField(reader.GetValue(0)) & "," & CsvField(reader.GetValue(1)) & "," & CsvField(reader.GetValue(2)) & "," & CsvField(reader.GetValue(3)) & "," & CsvField(reader.GetValue(4)) & "," & CsvField(reader.GetValue(5)) & "," & CsvField(reader.GetValue(6)) & "," & CsvField(reader.GetValue(7)) & "," & CsvField(reader.GetValue(8)) & "," & CsvField(reader.GetValue(9)))
             End While
             ' Closing the writer flushes its buffer. A file still open when an exception occurs
             ' can be left short or empty.
@@ -47,7 +51,7 @@ Partial Public Class MainForm
             sw = File.CreateText("AR.csv")
             sw.WriteLine("ACC_CODE,ADDRESS,PHONE,FAX,EMAIL,POSTAL_ADDRESS,REMARKS,CREDIT_PERIOD,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6) & "," & reader.GetValue(7) & "," & reader.GetValue(8) & "," & reader.GetValue(9))
+                sw.WriteLine(CsvField(reader.GetValue(0)) & "," & CsvField(reader.GetValue(1)) & "," & CsvField(reader.GetValue(2)) & "," & CsvField(reader.GetValue(3)) & "," & CsvField(reader.GetValue(4)) & "," & CsvField(reader.GetValue(5)) & "," & CsvField(reader.GetValue(6)) & "," & CsvField(reader.GetValue(7)) & "," & CsvField(reader.GetValue(8)) & "," & CsvField(reader.GetValue(9)))
             End While
             sw.Close()
             reader.Close()
@@ -56,7 +60,7 @@ Partial Public Class MainForm
             sw = File.CreateText("BRANCH.csv")
             sw.WriteLine("BRANCH,BRANCH_DESC")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1))
+                sw.WriteLine(reader.GetValue(0) & "," & CsvField(reader.GetValue(1)))
             End While
             sw.Close()
             reader.Close()
@@ -67,7 +71,7 @@ Partial Public Class MainForm
             sw = File.CreateText("USER.csv")
             sw.WriteLine("USER,USER_NAME")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1))
+                sw.WriteLine(reader.GetValue(0) & "," & CsvField(reader.GetValue(1)))
             End While
             sw.Close()
             reader.Close()
@@ -76,7 +80,7 @@ Partial Public Class MainForm
             sw = File.CreateText("DEPT.csv")
             sw.WriteLine("DEPT,DEPT_DESC")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1))
+                sw.WriteLine(reader.GetValue(0) & "," & CsvField(reader.GetValue(1)))
             End While
             sw.Close()
             reader.Close()
@@ -88,7 +92,7 @@ Partial Public Class MainForm
             sw = File.CreateText("CI_DETAILS.csv")
             sw.WriteLine("CI_NO,SL_NO,ACC_CODE,TRANS_DESC,CREDIT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
             End While
             sw.Close()
             reader.Close()
@@ -97,7 +101,7 @@ Partial Public Class MainForm
             sw = File.CreateText("CI_MASTER.csv")
             sw.WriteLine("CI_NO,CI_DATE,CI_NARRATION,CUSTOMER,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & CsvField(reader.GetValue(2)) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
             End While
             sw.Close()
             reader.Close()
@@ -106,7 +110,7 @@ Partial Public Class MainForm
             sw = File.CreateText("CN_DETAILS.csv")
             sw.WriteLine("CN_NO,SL_NO,ACC_CODE,TRANS_DESC,DEBIT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
             End While
             sw.Close()
             reader.Close()
@@ -115,7 +119,7 @@ Partial Public Class MainForm
             sw = File.CreateText("CN_MASTER.csv")
             sw.WriteLine("CN_NO,CN_DATE,CN_NARRATION,CR_ACCOUNT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & CsvField(reader.GetValue(2)) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
             End While
             sw.Close()
             reader.Close()
@@ -124,7 +128,7 @@ Partial Public Class MainForm
             sw = File.CreateText("DN_DETAILS.csv")
             sw.WriteLine("DN_NO,SL_NO,ACC_CODE,TRANS_DESC,CREDIT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
             End While
             sw.Close()
             reader.Close()
@@ -133,7 +137,7 @@ Partial Public Class MainForm
             sw = File.CreateText("DN_MASTER.csv")
             sw.WriteLine("DN_NO,DN_DATE,DN_NARRATION,DR_ACCOUNT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & CsvField(reader.GetValue(2)) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
             End While
             sw.Close()
             reader.Close()
@@ -142,7 +146,7 @@ Partial Public Class MainForm
             sw = File.CreateText("PV_DETAILS.csv")
             sw.WriteLine("PV_NO,SL_NO,ACC_CODE,TRANS_DESC,CREDIT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
             End While
             sw.Close()
             reader.Close()
@@ -151,7 +155,7 @@ Partial Public Class MainForm
             sw = File.CreateText("PV_MASTER.csv")
             sw.WriteLine("PV_NO,PV_DATE,PV_NARRATION,SUPPLIER,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & CsvField(reader.GetValue(2)) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
             End While
             sw.Close()
             reader.Close()
@@ -160,7 +164,7 @@ Partial Public Class MainForm
             sw = File.CreateText("RV_DETAILS.csv")
             sw.WriteLine("RV_NO,SL_NO,ACC_CODE,TRANS_DESC,DEBIT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
             End While
             sw.Close()
             reader.Close()
@@ -169,7 +173,7 @@ Partial Public Class MainForm
             sw = File.CreateText("RV_MASTER.csv")
             sw.WriteLine("RV_NO,RV_DATE,RV_NARRATION,CUSTOMER,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & CsvField(reader.GetValue(2)) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
             End While
             sw.Close()
             reader.Close()
@@ -178,7 +182,7 @@ Partial Public Class MainForm
             sw = File.CreateText("SI_DETAILS.csv")
             sw.WriteLine("SI_NO,SL_NO,ACC_CODE,TRANS_DESC,DEBIT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
             End While
             sw.Close()
             reader.Close()
@@ -187,7 +191,7 @@ Partial Public Class MainForm
             sw = File.CreateText("SI_MASTER.csv")
             sw.WriteLine("SI_NO,SI_DATE,SI_NARRATION,SUPPLIER,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & CsvField(reader.GetValue(2)) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5))
             End While
             sw.Close()
             reader.Close()
@@ -196,7 +200,7 @@ Partial Public Class MainForm
             sw = File.CreateText("JV_DETAILS.csv")
             sw.WriteLine("JV_NO,SL_NO,ACC_CODE,TRANS_DESC,DEBIT,CREDIT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6) & "," & reader.GetValue(7))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & Convert.ToString(reader.GetValue(5), CultureInfo.InvariantCulture) & "," & reader.GetValue(6) & "," & reader.GetValue(7))
             End While
             sw.Close()
             reader.Close()
@@ -205,7 +209,7 @@ Partial Public Class MainForm
             sw = File.CreateText("JV_MASTER.csv")
             sw.WriteLine("JV_NO,JV_DATE,JV_NARRATION")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & CsvField(reader.GetValue(2)))
             End While
             sw.Close()
             reader.Close()
@@ -214,7 +218,7 @@ Partial Public Class MainForm
             sw = File.CreateText("COA.csv")
             sw.WriteLine("ACC_CODE,ACC_NAME,MAIN_ACC")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2))
+                sw.WriteLine(reader.GetValue(0) & "," & CsvField(reader.GetValue(1)) & "," & reader.GetValue(2))
             End While
             sw.Close()
             reader.Close()
@@ -225,7 +229,7 @@ Partial Public Class MainForm
             sw = File.CreateText("CUST_MATCH.csv")
             sw.WriteLine("CUSTOMER,CR_DOC,DR_DOC,AMOUNT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & Convert.ToString(reader.GetValue(3), CultureInfo.InvariantCulture))
             End While
             sw.Close()
             reader.Close()
@@ -234,7 +238,7 @@ Partial Public Class MainForm
             sw = File.CreateText("SUPP_MATCH.csv")
             sw.WriteLine("SUPPLIER,DR_DOC,CR_DOC,AMOUNT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & Convert.ToString(reader.GetValue(3), CultureInfo.InvariantCulture))
             End While
             sw.Close()
             reader.Close()
@@ -243,7 +247,7 @@ Partial Public Class MainForm
             sw = File.CreateText("FA.csv")
             sw.WriteLine("ACC_CODE,PURCHASE_DATE,PURCHASE_PRICE,LIFE_MONTHS,BRANCH,DEPT,DISPOSAL_DATE,SALE_PRICE,DEPRECIATE")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6) & "," & reader.GetValue(7) & "," & reader.GetValue(8))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & Convert.ToString(reader.GetValue(2), CultureInfo.InvariantCulture) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6) & "," & Convert.ToString(reader.GetValue(7), CultureInfo.InvariantCulture) & "," & reader.GetValue(8))
             End While
             sw.Close()
             reader.Close()
@@ -254,13 +258,17 @@ Partial Public Class MainForm
             sw = File.CreateText("GL.csv")
             sw.WriteLine("ACC_CODE,DOC_NO,SL_NO,TRANS_DATE,TRANS_DESC,DEBIT,CREDIT,BRANCH,DEPT")
             While reader.Read
-                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6) & "," & reader.GetValue(7) & "," & reader.GetValue(8))
+                sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & CsvField(reader.GetValue(4)) & "," & Convert.ToString(reader.GetValue(5), CultureInfo.InvariantCulture) & "," & Convert.ToString(reader.GetValue(6), CultureInfo.InvariantCulture) & "," & reader.GetValue(7) & "," & reader.GetValue(8))
             End While
             sw.Close()
             reader.Close()
 
-            ' Called only on the success path, after every reader has been closed.
-            db.Dispose()
+            Finally
+                ' Runs on success and on error: closes the last writer and reader, then releases db.
+                If sw IsNot Nothing Then sw.Close()
+                If reader IsNot Nothing Then reader.Close()
+                db.Dispose()
+            End Try
 
             ' The message names the application folder, but the files are written wherever the
             ' relative names in CreateText resolved.
@@ -268,5 +276,13 @@ Partial Public Class MainForm
 
         End If
     End Sub
+
+    Private Function CsvField(ByVal value As Object) As String
+        Dim text As String = value & ""
+        If text.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            Return """" & text.Replace("""", """""") & """"
+        End If
+        Return text
+    End Function
 
 End Class

@@ -113,12 +113,20 @@ Public Class MainFormTests
         LogIn(Form, "ADMIN", "PASSWORD")
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "norlevo-export")
         IO.Directory.CreateDirectory(folder)
+        ' A description holding a comma, and an amount with decimals where the culture writes a
+        ' decimal comma: each stays one field.
+        Dim db As New NORLEVO.DataAccess
+        db.ExecuteCommand("INSERT INTO JV_DETAILS VALUES('JV2009010001', 1, '504', 'Rent, December', 12.50, 0, '01', '01')")
+        db.Dispose()
         Dim here As String = Environment.CurrentDirectory
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Environment.CurrentDirectory = folder
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Try
             Assert.Equal(2, ClickAnswering(Form.DataExport, Dialogs.Press("Yes"), Dialogs.Press("OK")).Count)
         Finally
             Environment.CurrentDirectory = here
+            Threading.Thread.CurrentThread.CurrentCulture = culture
         End Try
         Assert.Equal(24, IO.Directory.GetFiles(folder, "*.csv").Length)
         Dim coa As String() = IO.File.ReadAllLines(IO.Path.Combine(folder, "COA.csv"))
@@ -127,6 +135,7 @@ Public Class MainFormTests
         Assert.Contains("101,Fixed Assets,False", coa)
         Assert.Equal({"USER,USER_NAME", "ADMIN,Administrator"}, IO.File.ReadAllLines(IO.Path.Combine(folder, "USER.csv")))
         Assert.Single(IO.File.ReadAllLines(IO.Path.Combine(folder, "GL.csv")))
+        Assert.Equal("JV2009010001,1,504,""Rent, December"",12.5,0,01,01", IO.File.ReadAllLines(IO.Path.Combine(folder, "JV_DETAILS.csv"))(1))
     End Sub
 
     <Fact>
