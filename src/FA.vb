@@ -20,7 +20,7 @@ Public Class FA
         Dim DepMonths As Integer = 0
         Call New MyDatabaseDataSetTableAdapters.FATableAdapter().Insert(Code, CDate(aRow("PURCHASE_DATE")), CDec(aRow("PURCHASE_PRICE")), CShort(aRow("LIFE_MONTHS")), CStr(Field(aRow, "BRANCH")), CStr(Field(aRow, "DEPT")), CType(Field(aRow, "DISPOSAL_DATE"), Date?), CType(Field(aRow, "SALE_PRICE"), Decimal?), Depreciate)
         ' The asset's account and its 102 / 201 / 401 / 501 sister accounts, named as the stress
-        ' test names them (MainForm.4.vb).
+        ' test names them (MainForm.StressTest.vb).
         Accounts.Insert(Code, "ASSET " & Code, False)
         Accounts.Insert("102" & Code.Substring(3), "Acc. Dep. ASSET " & Code, False)
         Accounts.Insert("201" & Code.Substring(3), "FA Cost ASSET " & Code, False)

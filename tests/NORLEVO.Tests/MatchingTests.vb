@@ -14,7 +14,7 @@ Public Class MatchingTests
         db.Dispose()
     End Sub
 
-    ' A document's GL rows as MainForm.4.vb writes them: the party line (SL_NO 1) on the debit side
+    ' A document's GL rows as MainForm.StressTest.vb writes them: the party line (SL_NO 1) on the debit side
     ' (debit > 0) or the credit side, the other account's line (SL_NO 2) against it.
     Private Shared Sub Document(ByVal account As String, ByVal doc As String, ByVal day As Date, ByVal debit As Decimal, ByVal credit As Decimal, ByVal other As String)
         Dim db As New NORLEVO.DataAccess
