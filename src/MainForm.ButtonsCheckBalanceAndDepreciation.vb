@@ -236,9 +236,10 @@ Partial Public Class MainForm
             MainSeq = "AD" & aDate.Year.ToString("0000") & aDate.Month.ToString("00") & CInt(SubSeq).ToString("0000")
             ' The last month takes the remainder instead of the rounded amount, so the months add
             ' up to the purchase price exactly. For example, 1000 over 3 months gives 333.33,
-            ' 333.33 and then 1000 - 666.66 = 333.34.
-            SeqDA.ExecuteCommand("INSERT INTO GL VALUES('" & "501" & AccCode.Substring(3).Replace("'", "''") & "', '" & MainSeq & "', 1, '" & aDate.ToString("dd-MMM-yyyy") & "', 'Month No. " & ctr + 1 & "', " & IIf(ctr = DepMonths - 1, PurchasePrice - MthDepAmt * (DepMonths - 1), MthDepAmt) & ", 0, '" & MainCat & "', '" & SubCat & "')")
-            SeqDA.ExecuteCommand("INSERT INTO GL VALUES('" & "102" & AccCode.Substring(3).Replace("'", "''") & "', '" & MainSeq & "', 2, '" & aDate.ToString("dd-MMM-yyyy") & "', 'Month No. " & ctr + 1 & "', 0, " & IIf(ctr = DepMonths - 1, PurchasePrice - MthDepAmt * (DepMonths - 1), MthDepAmt) & ", '" & MainCat & "', '" & SubCat & "')")
+            ' 333.33 and then 1000 - 666.66 = 333.34. The amount is written with a point before its
+            ' decimals whatever the culture, as SQL reads it.
+            SeqDA.ExecuteCommand("INSERT INTO GL VALUES('" & "501" & AccCode.Substring(3).Replace("'", "''") & "', '" & MainSeq & "', 1, '" & aDate.ToString("dd-MMM-yyyy") & "', 'Month No. " & ctr + 1 & "', " & Convert.ToString(IIf(ctr = DepMonths - 1, PurchasePrice - MthDepAmt * (DepMonths - 1), MthDepAmt), Globalization.CultureInfo.InvariantCulture) & ", 0, '" & MainCat & "', '" & SubCat & "')")
+            SeqDA.ExecuteCommand("INSERT INTO GL VALUES('" & "102" & AccCode.Substring(3).Replace("'", "''") & "', '" & MainSeq & "', 2, '" & aDate.ToString("dd-MMM-yyyy") & "', 'Month No. " & ctr + 1 & "', 0, " & Convert.ToString(IIf(ctr = DepMonths - 1, PurchasePrice - MthDepAmt * (DepMonths - 1), MthDepAmt), Globalization.CultureInfo.InvariantCulture) & ", '" & MainCat & "', '" & SubCat & "')")
         Next ctr
 
         SeqDA.Dispose()

@@ -125,7 +125,14 @@ Public Class MasterDataTests
     <Fact>
     Public Sub FAPostingsBalanceTheLastMonthTakesTheRemainderAndANonDepreciatingAssetPostsItsProcurementAlone()
         LogIn(Form, "ADMIN", "PASSWORD")
-        AddAndSave(Form.FA, {"10100010001", Nothing, #1/1/2009#, 1000D, 3, "01", "01", True}, {"10100010002", Nothing, #1/15/2009#, 500D, 12, "01", "01", False})
+        ' Where the culture writes a decimal comma too.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            AddAndSave(Form.FA, {"10100010001", Nothing, #1/1/2009#, 1000D, 3, "01", "01", True}, {"10100010002", Nothing, #1/15/2009#, 500D, 12, "01", "01", False})
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM (SELECT DOC_NO FROM GL GROUP BY DOC_NO HAVING SUM(DEBIT - CREDIT) <> 0) AS UNBALANCED"))
         Assert.Equal({333.33D, 333.33D, 333.34D}, DepreciationOf("10200010001"))
         Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM GL WHERE DOC_NO = 'FA2009010002'"))
