@@ -19,7 +19,7 @@ Public Class DataAccess
         Com.Connection = MyConnection
         Com.CommandType = CommandType.Text
         Com.CommandText = SQLText
-        ' New SQL passes its values as parameters (@name); the SQL of the first commit has none.
+        ' Values go in as parameters (@name); SQL that names none takes none.
         Com.Parameters.AddRange(Parameters)
         Return Com.ExecuteNonQuery
     End Function
@@ -28,7 +28,7 @@ Public Class DataAccess
         Com.Connection = MyConnection
         Com.CommandType = CommandType.Text
         Com.CommandText = SQLText
-        ' New SQL passes its values as parameters (@name); the SQL of the first commit has none.
+        ' Values go in as parameters (@name); SQL that names none takes none.
         Com.Parameters.AddRange(Parameters)
         Dim Ds As SqlCeDataReader
         ' The reader reads through the shared connection, so it only works until Dispose closes
@@ -41,7 +41,7 @@ Public Class DataAccess
         Com.Connection = MyConnection
         Com.CommandType = CommandType.Text
         Com.CommandText = SQLText
-        ' New SQL passes its values as parameters (@name); the SQL of the first commit has none.
+        ' Values go in as parameters (@name); SQL that names none takes none.
         Com.Parameters.AddRange(Parameters)
         ' Gives the first column of the first row, or Nothing when no rows come back.
         Return Com.ExecuteScalar
