@@ -92,7 +92,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("CI_DETAILS.csv")
                 sw.WriteLine("CI_NO,SL_NO,ACC_CODE,TRANS_DESC,CREDIT,BRANCH,DEPT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & CsvField(reader.GetValue(4)) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
                 End While
                 sw.Close()
                 reader.Close()
@@ -110,7 +110,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("CN_DETAILS.csv")
                 sw.WriteLine("CN_NO,SL_NO,ACC_CODE,TRANS_DESC,DEBIT,BRANCH,DEPT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & CsvField(reader.GetValue(4)) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
                 End While
                 sw.Close()
                 reader.Close()
@@ -128,7 +128,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("DN_DETAILS.csv")
                 sw.WriteLine("DN_NO,SL_NO,ACC_CODE,TRANS_DESC,CREDIT,BRANCH,DEPT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & CsvField(reader.GetValue(4)) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
                 End While
                 sw.Close()
                 reader.Close()
@@ -146,7 +146,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("PV_DETAILS.csv")
                 sw.WriteLine("PV_NO,SL_NO,ACC_CODE,TRANS_DESC,CREDIT,BRANCH,DEPT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & CsvField(reader.GetValue(4)) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
                 End While
                 sw.Close()
                 reader.Close()
@@ -164,7 +164,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("RV_DETAILS.csv")
                 sw.WriteLine("RV_NO,SL_NO,ACC_CODE,TRANS_DESC,DEBIT,BRANCH,DEPT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & CsvField(reader.GetValue(4)) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
                 End While
                 sw.Close()
                 reader.Close()
@@ -182,7 +182,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("SI_DETAILS.csv")
                 sw.WriteLine("SI_NO,SL_NO,ACC_CODE,TRANS_DESC,DEBIT,BRANCH,DEPT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & CsvField(reader.GetValue(4)) & "," & reader.GetValue(5) & "," & reader.GetValue(6))
                 End While
                 sw.Close()
                 reader.Close()
@@ -200,7 +200,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("JV_DETAILS.csv")
                 sw.WriteLine("JV_NO,SL_NO,ACC_CODE,TRANS_DESC,DEBIT,CREDIT,BRANCH,DEPT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & Convert.ToString(reader.GetValue(4), CultureInfo.InvariantCulture) & "," & Convert.ToString(reader.GetValue(5), CultureInfo.InvariantCulture) & "," & reader.GetValue(6) & "," & reader.GetValue(7))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)) & "," & CsvField(reader.GetValue(4)) & "," & CsvField(reader.GetValue(5)) & "," & reader.GetValue(6) & "," & reader.GetValue(7))
                 End While
                 sw.Close()
                 reader.Close()
@@ -229,7 +229,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("CUST_MATCH.csv")
                 sw.WriteLine("CUSTOMER,CR_DOC,DR_DOC,AMOUNT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & Convert.ToString(reader.GetValue(3), CultureInfo.InvariantCulture))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)))
                 End While
                 sw.Close()
                 reader.Close()
@@ -238,7 +238,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("SUPP_MATCH.csv")
                 sw.WriteLine("SUPPLIER,DR_DOC,CR_DOC,AMOUNT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & Convert.ToString(reader.GetValue(3), CultureInfo.InvariantCulture))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & CsvField(reader.GetValue(3)))
                 End While
                 sw.Close()
                 reader.Close()
@@ -247,7 +247,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("FA.csv")
                 sw.WriteLine("ACC_CODE,PURCHASE_DATE,PURCHASE_PRICE,LIFE_MONTHS,BRANCH,DEPT,DISPOSAL_DATE,SALE_PRICE,DEPRECIATE")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & Convert.ToString(reader.GetValue(2), CultureInfo.InvariantCulture) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6) & "," & Convert.ToString(reader.GetValue(7), CultureInfo.InvariantCulture) & "," & reader.GetValue(8))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & CsvField(reader.GetValue(2)) & "," & reader.GetValue(3) & "," & reader.GetValue(4) & "," & reader.GetValue(5) & "," & reader.GetValue(6) & "," & CsvField(reader.GetValue(7)) & "," & reader.GetValue(8))
                 End While
                 sw.Close()
                 reader.Close()
@@ -258,7 +258,7 @@ Partial Public Class MainForm
                 sw = File.CreateText("GL.csv")
                 sw.WriteLine("ACC_CODE,DOC_NO,SL_NO,TRANS_DATE,TRANS_DESC,DEBIT,CREDIT,BRANCH,DEPT")
                 While reader.Read
-                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & CsvField(reader.GetValue(4)) & "," & Convert.ToString(reader.GetValue(5), CultureInfo.InvariantCulture) & "," & Convert.ToString(reader.GetValue(6), CultureInfo.InvariantCulture) & "," & reader.GetValue(7) & "," & reader.GetValue(8))
+                    sw.WriteLine(reader.GetValue(0) & "," & reader.GetValue(1) & "," & reader.GetValue(2) & "," & reader.GetValue(3) & "," & CsvField(reader.GetValue(4)) & "," & CsvField(reader.GetValue(5)) & "," & CsvField(reader.GetValue(6)) & "," & reader.GetValue(7) & "," & reader.GetValue(8))
                 End While
                 sw.Close()
                 reader.Close()
@@ -277,8 +277,10 @@ Partial Public Class MainForm
         End If
     End Sub
 
+    ' A field's text, with a point before an amount's decimals whatever the culture, quoted where
+    ' it holds a comma, quote or line break.
     Private Function CsvField(ByVal value As Object) As String
-        Dim text As String = value & ""
+        Dim text As String = Convert.ToString(value, CultureInfo.InvariantCulture)
         If text.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
             Return """" & text.Replace("""", """""") & """"
         End If
