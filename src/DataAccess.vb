@@ -1,6 +1,7 @@
 Imports System.Data.SqlServerCe
 Public Class DataAccess
     Dim MyConnection As SqlCeConnection
+    Dim MyTransaction As SqlCeTransaction
     Public Sub New()
         MyConnection = New SqlCeConnection()
         ' The database file is found in the program's startup folder, whatever the current
@@ -11,6 +12,8 @@ Public Class DataAccess
         MyConnection.Open()
     End Sub
     Public Sub Dispose()
+        ' Work done since BeginTransaction is kept: closing the connection alone would undo it.
+        If MyTransaction IsNot Nothing Then MyTransaction.Commit()
         MyConnection.Close()
         MyConnection = Nothing
     End Sub
@@ -19,6 +22,7 @@ Public Class DataAccess
         Com.Connection = MyConnection
         Com.CommandType = CommandType.Text
         Com.CommandText = SQLText
+        Com.Transaction = MyTransaction
         ' Values go in as parameters (@name); SQL that names none takes none.
         Com.Parameters.AddRange(Parameters)
         Return Com.ExecuteNonQuery
@@ -28,6 +32,7 @@ Public Class DataAccess
         Com.Connection = MyConnection
         Com.CommandType = CommandType.Text
         Com.CommandText = SQLText
+        Com.Transaction = MyTransaction
         ' Values go in as parameters (@name); SQL that names none takes none.
         Com.Parameters.AddRange(Parameters)
         Dim Ds As SqlCeDataReader
@@ -41,13 +46,14 @@ Public Class DataAccess
         Com.Connection = MyConnection
         Com.CommandType = CommandType.Text
         Com.CommandText = SQLText
+        Com.Transaction = MyTransaction
         ' Values go in as parameters (@name); SQL that names none takes none.
         Com.Parameters.AddRange(Parameters)
         ' Gives the first column of the first row, or Nothing when no rows come back.
         Return Com.ExecuteScalar
     End Function
     Public Function BeginTransaction() As Boolean
-        MyConnection.BeginTransaction()
+        MyTransaction = MyConnection.BeginTransaction()
         Return True
     End Function
 End Class

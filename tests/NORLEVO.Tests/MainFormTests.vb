@@ -1,6 +1,6 @@
 ''' <summary>
 ''' MainForm's own jobs: start, log in, Change PW, Check Balance, Data Export, Stress Test, Reset DB,
-''' About and Exit.
+''' About and Exit; and the DataAccess that every job shares.
 ''' </summary>
 Public Class MainFormTests
     Inherits ProgramTest
@@ -105,6 +105,15 @@ Public Class MainFormTests
             Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM " & table & " = 'CI2009010002'"))
             Assert.NotEqual(0L, Scalar("SELECT COUNT(*) FROM " & table & " = 'CI2009010001'"))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub DataAccessKeepsTheWorkOfATransactionWhenDisposed()
+        Dim db As New NORLEVO.DataAccess
+        db.BeginTransaction()
+        db.ExecuteCommand("INSERT INTO BRANCH VALUES('02', 'Second')")
+        db.Dispose()
+        Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM BRANCH WHERE BRANCH = '02'"))
     End Sub
 
     <Fact>
